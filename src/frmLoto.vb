@@ -33,7 +33,7 @@ Friend Class frmLoto
 	End Sub
 
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
-		VB.End()
+		End
 	End Sub
 
 	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
@@ -48,7 +48,7 @@ Friend Class frmLoto
 		If Shift = 0 Then
 			Select Case KeyCode
 				Case System.Windows.Forms.Keys.Escape '  ESCAPE	- Proqramdan Cix
-					VB.End()
+					End
 				Case System.Windows.Forms.Keys.F1
 					If RadioButton1.Checked Then
 						VBMath.Randomize()

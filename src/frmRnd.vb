@@ -25,7 +25,7 @@ Friend Class frmRnd
 				If MsgBox("Mevcut kombinasyon listesini yenisi ile değiştirmek istiyormusunuz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, " ON NUMARA Uyarlama 3.0") <> MsgBoxResult.Yes Then Exit Sub
 			End If
 			
-			Randomize(Timer)
+			Randomize(DateAndTime.Timer)
 			YeniListeYap()
 			frmComLst.Show()
 			Close()
@@ -46,7 +46,7 @@ Friend Class frmRnd
 				Exit Sub
 			End If
 			
-			Randomize(Timer)
+			Randomize(DateAndTime.Timer)
 			MevcutListeyeEkle()
 			frmComLst.Show()
 			Close()
