@@ -32,7 +32,7 @@ Friend Class frmLoto
         End If
 	End Sub
 
-	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click, mnuExit.Click
 		End
 	End Sub
 
