@@ -12,11 +12,55 @@ Partial Friend Class frmArbitGrp
 		' Row 0 of a BWin column holds the number of balls in that group. Rows 1 to 44 hold the
 		' ball numbers.
 		If BWin(0, AktifPencere) > 0 Then
-			For x = 0 To BWin(0, AktifPencere)
+			For x = 1 To BWin(0, AktifPencere)
 				cmdBall.Item(BWin(x, AktifPencere)).Font = VB6.FontChangeBold(cmdBall.Item(BWin(x, AktifPencere)).Font, False)
 				BWin(x, AktifPencere) = 0
 			Next x
 			BWin(0, AktifPencere) = 0
+		End If
+	End Sub
+	
+	Private Sub cmdBall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBall.Click
+		Index = cmdBall.GetIndex(sender)
+		' A ball already in a group, or a full group, takes no more.
+		For x = 1 To 10
+			For y = 1 To BWin(0, x)
+				If BWin(y, x) = Index Then
+					Beep()
+					Exit Sub
+				End If
+			Next y
+		Next x
+		If BWin(0, AktifPencere) >= 44 Then
+			Beep()
+			Exit Sub
+		End If
+		BWin(0, AktifPencere) = BWin(0, AktifPencere) + 1
+		BWin(BWin(0, AktifPencere), AktifPencere) = Index
+		cmdBall.Item(Index).Font = VB6.FontChangeBold(cmdBall.Item(Index).Font, True)
+		lblWindow.Item(AktifPencere - 1).Text = lblWindow.Item(AktifPencere - 1).Text & Format(Index, "00") & " "
+	End Sub
+	
+	''' <summary>
+	''' Shows BWin, WMin and WMax: each group's balls in its window, its limits in its combos and
+	''' grouped balls in bold. The first group is made active when none is.
+	''' </summary>
+	Private Sub ActivateOptions()
+		For x = 1 To 80
+			cmdBall.Item(x).Font = VB6.FontChangeBold(cmdBall.Item(x).Font, False)
+		Next x
+		For x = 1 To 10
+			lblWindow.Item(x - 1).Text = ""
+			Combo1.Item(x - 1).Text = CStr(WMin(x - 1))
+			Combo2.Item(x - 1).Text = CStr(WMax(x - 1))
+			For y = 1 To BWin(0, x)
+				cmdBall.Item(BWin(y, x)).Font = VB6.FontChangeBold(cmdBall.Item(BWin(y, x)).Font, True)
+				lblWindow.Item(x - 1).Text = lblWindow.Item(x - 1).Text & Format(BWin(y, x), "00") & " "
+			Next y
+		Next x
+		If AktifPencere = 0 Then
+			Option1.Item(0).Checked = True
+			AktifPencere = 1
 		End If
 	End Sub
 	

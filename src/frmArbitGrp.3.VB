@@ -166,7 +166,7 @@ Partial Friend Class frmArbitGrp
 							OK = False
 							Exit For
 						Else
-							y = WinMax(x)
+							y = WMax(x)
 							If CBB > y Then 'We have found too many balls than expected
 								OK = False
 								Exit For
