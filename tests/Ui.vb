@@ -77,6 +77,7 @@ Public MustInherit Class ProgramTest
         For Each Values As Array In {Torba, Banko, Numara, BWin, WMin, WMax}
             Array.Clear(Values, 0, Values.Length)
         Next
+        ONNConfig = New ONN_Config_Structure
         Loto = Global.ONNUMARA.My.MyProject.Forms.frmLoto
         Loto.Show()
         WaitFor(Function() Not Loto.Timer1.Enabled)
@@ -89,6 +90,60 @@ Public MustInherit Class ProgramTest
         Directory.SetCurrentDirectory(Path.GetTempPath())
         Directory.Delete(Folder, True)
     End Sub
+
+    ''' <summary>The open window of that kind.</summary>
+    Friend Function Opened(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>Puts the balls into the bag through the bag window (F2).</summary>
+    Friend Sub ChooseBag(ParamArray Balls() As Short)
+        Press(Loto, Keys.F2)
+        Dim Window = Opened(Of frmBalls)()
+        For Each Ball In Balls
+            Window.cmdBall(Ball).PerformClick()
+        Next
+        Window.Close()
+    End Sub
+
+    ''' <summary>Makes the balls the bankers through the banker window (F3): count, boxes, apply.</summary>
+    Friend Sub ChooseBankers(ParamArray Balls() As Short)
+        Press(Loto, Keys.F3)
+        Dim Window = Opened(Of frmBanko)()
+        Press(Window, Keys.F4 + Balls.Length)
+        For i = 0 To Balls.Length - 1
+            Window.Text1(i).Text = Balls(i)
+        Next
+        Press(Window, Keys.F1)
+        Window.Close()
+    End Sub
+
+    ''' <summary>Writes ONNUMARA.LST in the program's record layout.</summary>
+    Friend Shared Sub WriteList(ParamArray Columns As Short()())
+        Dim Record As New OnNumaraKolonu
+        Record.Initialize()
+        Dim File = FreeFile()
+        FileOpen(File, "ONNUMARA.LST", OpenMode.Random, , , Len(Record))
+        For i = 0 To Columns.Length - 1
+            Array.Copy(Columns(i), 0, Record.Sayi, 1, 10)
+            FilePut(File, Record, i + 1)
+        Next
+        FileClose(File)
+    End Sub
+
+    Friend Shared Function ReadList() As List(Of Short())
+        Dim Columns As New List(Of Short())
+        Dim Record As New OnNumaraKolonu
+        Record.Initialize()
+        Dim File = FreeFile()
+        FileOpen(File, "ONNUMARA.LST", OpenMode.Random, , , Len(Record))
+        For i = 1 To FileLen("ONNUMARA.LST") \ Len(Record)
+            FileGet(File, Record, i)
+            Columns.Add(Record.Sayi.Skip(1).ToArray())
+        Next
+        FileClose(File)
+        Return Columns
+    End Function
 
     ''' <summary>The ten numbers that the main window shows.</summary>
     Friend Function Shown() As Short()
