@@ -118,6 +118,10 @@ Public MustInherit Class ProgramTest
         Window.Close()
     End Sub
 
+    Friend Shared Function BallsFrom(ByVal First As Short, ByVal Last As Short) As Short()
+        Return Enumerable.Range(First, Last - First + 1).Select(Function(Ball) CShort(Ball)).ToArray()
+    End Function
+
     ''' <summary>Writes ONNUMARA.LST in the program's record layout.</summary>
     Friend Shared Sub WriteList(ParamArray Columns As Short()())
         Dim Record As New OnNumaraKolonu
