@@ -182,12 +182,10 @@ L2:
 			StrSayi(8) = CStr(Kolon.Sayi(8))
 			StrSayi(9) = CStr(Kolon.Sayi(9))
 			StrSayi(10) = CStr(Kolon.Sayi(10))
-			' Only the six numbers written to the text line are padded; the sum still covers all
-			' ten.
-			For Q = 1 To 6
+			For Q = 1 To 10
 				If Len(StrSayi(Q)) < 2 Then StrSayi(Q) = "0" & StrSayi(Q)
 			Next Q
-			txtDocument = "Kolon " & StrKayitNo & " - " & StrSayi(1) & ", " & StrSayi(2) & ", " & StrSayi(3) & ", " & StrSayi(4) & ", " & StrSayi(5) & ", " & StrSayi(6) & "  [" & StrSayi(0) & "]" & Chr(13) & Chr(10)
+			txtDocument = "Kolon " & StrKayitNo & " - " & StrSayi(1) & ", " & StrSayi(2) & ", " & StrSayi(3) & ", " & StrSayi(4) & ", " & StrSayi(5) & ", " & StrSayi(6) & ", " & StrSayi(7) & ", " & StrSayi(8) & ", " & StrSayi(9) & ", " & StrSayi(10) & "  [" & StrSayi(0) & "]" & Chr(13) & Chr(10)
 			
 			For L = ByteVal + 1 To ByteVal + Len(txtDocument)
 				PrtVL.Value = Mid(txtDocument, L - ByteVal, 1)
