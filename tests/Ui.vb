@@ -25,6 +25,15 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' Raises a control's event as the user or the window manager would, through its protected
+    ''' On... method: "OnClick" for a click on a label, "OnActivated" for a window brought to the
+    ''' front (under Xvfb no window manager activates windows).
+    ''' </summary>
+    Sub Raise(ByVal Target As Control, ByVal Handler As String)
+        Target.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
     ''' Runs Action and answers each dialog that it opens with the next answer: typed and accepted
     ''' in a box with a text field, else the caption of the button to click. A dialog with no answer
     ''' left is cancelled. Returns the dialogs' messages (an InputBox gives its title).
