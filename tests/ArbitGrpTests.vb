@@ -101,6 +101,17 @@ Public Class ArbitGrpTests
         Dim List = ReadList()
         Assert.Equal(20, List.Count)
         Assert.All(List, AddressOf AssertKeepsTheGroups)
+
+        ' A second list replaces the first, which is kept in ONNUMARA.OLD; İptal stops it.
+        Answer(Sub() Press(Window, Keys.F5), "Yes")
+        Combinator.Text1.Text = "100000"
+        Combinator.Command1.PerformClick()
+        WaitFor(Function() File.Exists("ONNUMARA.LST") AndAlso FileLen("ONNUMARA.LST") >= 5 * 22)
+        Combinator.Command2.PerformClick()
+        Assert.False(Combinator.Timer1.Enabled)
+        Assert.Equal("Kapat", Combinator.Command2.Text)
+        Assert.InRange(ReadList().Count, 5, 1000)
+        Assert.Equal(20 * 22, FileLen("ONNUMARA.OLD"))
     End Sub
 
     <Fact> Public Sub PruneRemovesTheColumnsThatBreakTheGroups()
