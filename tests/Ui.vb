@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives the program's forms as a user would: pumps their message loop, presses keys, and
 ''' answers the modal dialogs (MsgBox, InputBox, the print dialog) that an action opens.
