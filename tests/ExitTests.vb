@@ -13,12 +13,23 @@ Public Class ExitTests
     <InlineData("key --window {0} Escape")>
     <InlineData("mousemove --window {0} 38 14 click 1 sleep 1 key --window {0} Up Return")>
     Public Sub EscAndKolonCikisEndTheProgram(ByVal Input As String)
+        ' Windows of this process that are closed but not yet gone may bear the same title.
+        Dim Others = Run("xdotool", "search --name RANDOM").Split()
         Using Program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ONNUMARA.exe") & """") With {.UseShellExecute = False, .WorkingDirectory = Path.GetTempPath()})
-            Dim Window = Run("xdotool", "search --sync --name RANDOM").Split().First()
+            Dim Window As String = Nothing
+            WaitFor(Function()
+                        Window = Run("xdotool", "search --name RANDOM").Split().Except(Others).FirstOrDefault(Function(Id) Id <> "")
+                        Return Window IsNot Nothing
+                    End Function)
             Threading.Thread.Sleep(1000)
-            Run("xdotool", String.Format(Input, Window))
             Try
-                Assert.True(Program.WaitForExit(10000))
+                ' A window just shown may not take input yet, so the input is given again until
+                ' the program ends.
+                For Attempt = 1 To 5
+                    Run("xdotool", String.Format(Input, Window))
+                    If Program.WaitForExit(3000) Then Exit For
+                Next
+                Assert.True(Program.HasExited)
                 Assert.Equal(0, Program.ExitCode)
             Finally
                 If Not Program.HasExited Then Program.Kill()
