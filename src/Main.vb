@@ -100,7 +100,7 @@ Module Main
 				For i = 0 To 80
 					TorbaTop(i) = False 'top kartını kapat
 				Next 
-				For i = 0 To Torba(0)
+				For i = 1 To Torba(0)
 					If Torba(i) > 0 Then
 						TorbaTop(Torba(i)) = True 'Torba dizisindeki kartları aç
 					End If
@@ -113,6 +113,7 @@ Module Main
 					Next 
 				End If
 				
+				GRSBTorba(0) = 0
 				For i = 1 To 80
 					If TorbaTop(i) Then
 						GRSMax = GRSMax + 1

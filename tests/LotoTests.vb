@@ -9,27 +9,29 @@ Public Class LotoTests
         WaitFor(Function() Loto.Label11.Text.Contains("Saat:"))
     End Sub
 
+    ''' <summary>A bag of eight balls without ball 8 and two bankers: every column is those ten.</summary>
     <Fact> Public Sub ColumnFromBagAndBankersHoldsOnlyThemAndEveryBanker()
-        Dim Bag As Short() = {3, 7, 11, 15, 19, 23, 27, 31, 35, 39, 43}
+        Dim Bag As Short() = {3, 7, 11, 15, 19, 23, 27, 31}
         ChooseBag(Bag)
         ChooseBankers(50, 60)
-        Loto.Command1.PerformClick()
-        WaitFor(Function() Not Loto.Timer1.Enabled)
-        Dim Column = Shown()
-        Assert.Equal(10, Column.Distinct().Count())
-        Assert.All(Column, Sub(Ball) Assert.Contains(Ball, Bag.Concat({50S, 60S})))
-        Assert.Contains(50S, Column)
-        Assert.Contains(60S, Column)
+        For Draw = 1 To 3
+            Loto.Command1.PerformClick()
+            WaitFor(Function() Not Loto.Timer1.Enabled)
+            Assert.Equal(Bag.Concat({50S, 60S}), Shown().OrderBy(Function(b) b))
+        Next
     End Sub
 
+    ''' <summary>Bankers with no bag, then a bag of seven balls without ball 7 and two bankers.</summary>
     <Fact> Public Sub ColumnNeedsTenBallsInBagAndBankers()
-        ChooseBag(1, 2, 3, 4, 5, 6, 7)
+        Dim Draw As Action = Sub()
+                                 Press(Loto, Keys.F1)
+                                 WaitFor(Function() Not Loto.Timer1.Enabled)
+                             End Sub
+        ChooseBankers(7)
+        Assert.Contains("En az 10 top", Assert.Single(Answer(Draw, "OK")))
+        ChooseBag(1, 2, 3, 4, 5, 6, 10)
         ChooseBankers(8, 9)
-        Dim Messages = Answer(Sub()
-                                  Press(Loto, Keys.F1)
-                                  WaitFor(Function() Not Loto.Timer1.Enabled)
-                              End Sub, "OK")
-        Assert.Contains("En az 10 top", Assert.Single(Messages))
+        Assert.Contains("En az 10 top", Assert.Single(Answer(Draw, "OK")))
     End Sub
 
     ''' <summary>Writes ONNUMARA.CFG: groups 1 to 6, 11 to 16 and 21 to 26 with the given limits.</summary>
