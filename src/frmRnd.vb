@@ -173,7 +173,7 @@ LOOP1:
 			For y = 1 To Havuz(0)
 				z = Havuz(y)
 				If z < 1 Then
-					Havuz(0) = Havuz(0) - 1
+					Havuz(0) = t
 				Else
 					t = t + 1
 					Havuz(0) = t
@@ -271,7 +271,7 @@ LOOP1:
 			For y = 1 To Havuz(0)
 				z = Havuz(y)
 				If z < 1 Then
-					Havuz(0) = Havuz(0) - 1
+					Havuz(0) = t
 				Else
 					t = t + 1
 					Havuz(0) = t

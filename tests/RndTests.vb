@@ -2,7 +2,7 @@ Public Class RndTests
     Inherits ProgramTest
 
     <Fact> Public Sub NewListHoldsTheColumnsAskedFromBagAndBankers()
-        Dim Bag = BallsFrom(1, 20)
+        Dim Bag = BallsFrom(1, 8)
         ChooseBag(Bag)
         ChooseBankers(30, 31)
         Loto.ListRnd.PerformClick()
@@ -12,18 +12,12 @@ Public Class RndTests
         Assert.Contains("25 kolon", Assert.Single(Messages))
         Dim List = ReadList()
         Assert.Equal(25, List.Count)
-        Assert.All(List, Sub(Column)
-                             Assert.Equal(Column.Distinct().OrderBy(Function(b) b), Column)
-                             Assert.Equal(10, Column.Length)
-                             Assert.Subset(New HashSet(Of Short)(Bag.Concat({30S, 31S})), New HashSet(Of Short)(Column))
-                             Assert.Contains(30S, Column)
-                             Assert.Contains(31S, Column)
-                         End Sub)
+        Assert.All(List, Sub(Column) Assert.Equal(Bag.Concat({30S, 31S}), Column))
         Assert.True(Opened(Of frmComLst).Visible)
     End Sub
 
     <Fact> Public Sub AppendingAddsAfterTheListWithinTheLimit()
-        ChooseBag(BallsFrom(1, 20))
+        ChooseBag(BallsFrom(1, 10))
         Dim First = BallsFrom(41, 50)
         WriteList(First, First, First)
         Loto.ListRnd.PerformClick()
@@ -38,7 +32,7 @@ Public Class RndTests
         Dim List = ReadList()
         Assert.Equal(7, List.Count)
         Assert.Equal(First, List(2))
-        Assert.All(List.Skip(3), Sub(Column) Assert.All(Column, Sub(Ball) Assert.InRange(Ball, 1S, 20S)))
+        Assert.All(List.Skip(3), Sub(Column) Assert.Equal(BallsFrom(1, 10), Column))
     End Sub
 
     <Fact> Public Sub CountsOutsideTheLimitsAreRefused()
