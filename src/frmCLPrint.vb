@@ -204,10 +204,10 @@ L2:
 		FileClose(NF)
 		Me.Text = " ON NUMARA Uyarlama 3.0 RANDOMİZER"
 		
-		KayitNo = CShort(FileLen("ONNUMARA.TXT"))
+		ByteVal = FileLen("ONNUMARA.TXT")
 		
 		Beep()
-		MsgBox(Str(KayitNo) & " byte ""ONNUMARA.TXT"" dosyasına yazıldı.", MsgBoxStyle.OkOnly, "ON NUMARA Uyarlama 3.0")
+		MsgBox(Str(ByteVal) & " byte ""ONNUMARA.TXT"" dosyasına yazıldı.", MsgBoxStyle.OkOnly, "ON NUMARA Uyarlama 3.0")
 	End Sub
 	
 	Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage

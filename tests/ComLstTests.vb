@@ -71,16 +71,18 @@ Public Class ComLstTests
         Return Opened(Of frmCLPrint)()
     End Function
 
+    ''' <summary>A range of 599 columns makes ONNUMARA.TXT longer than 32767 bytes.</summary>
     <Fact> Public Sub WritesTheChosenRangeToTheTextFile()
-        Dim Window = OpenPrinting(Keys.F1)
-        Assert.Equal("60", Window.Text2.Text)
+        Press(OpenList(Columns(600)), Keys.F1)
+        Dim Window = Opened(Of frmCLPrint)()
+        Assert.Equal("600", Window.Text2.Text)
         Window.Text1.Text = "2"
-        Window.Text2.Text = "3"
-        Answer(Sub() Press(Window, Keys.F1), "Yes", "OK")
+        Dim Messages = Answer(Sub() Press(Window, Keys.F1), "Yes", "OK")
         Dim Lines = File.ReadAllLines("ONNUMARA.TXT")
-        Assert.Equal("Kolon 2 - 02, 03, 04, 05, 06, 07, 08, 09, 10, 11  [065]", Lines(3))
-        Assert.Equal("Kolon 3 - 03, 04, 05, 06, 07, 08, 09, 10, 11, 12  [075]", Lines(4))
-        Assert.Equal("< Toplam 2 kolon. >", Lines(6))
+        Assert.Equal("Kolon 002 - 02, 03, 04, 05, 06, 07, 08, 09, 10, 11  [065]", Lines(3))
+        Assert.Equal("Kolon 003 - 03, 04, 05, 06, 07, 08, 09, 10, 11, 12  [075]", Lines(4))
+        Assert.Equal("< Toplam 599 kolon. >", Lines.Last())
+        Assert.Contains(" " & FileLen("ONNUMARA.TXT") & " byte", Messages(1))
     End Sub
 
     <Fact> Public Sub PrintsTheChosenRangeOnThePrinter()
