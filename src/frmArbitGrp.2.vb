@@ -166,6 +166,10 @@ Partial Friend Class frmArbitGrp
 		If z <> 10 Then
 			Beep()
 			MsgBox("Görünen guruplama koşullarına uygun kombinasyon yok!", MsgBoxStyle.Exclamation, " ON NUMARA Uyarlama 3.0")
+			' Number holds group numbers here, not balls, so it is cleared and F7 saves nothing.
+			For x = 1 To 10
+				Number(x) = 0
+			Next x
 		Else
 			' Number(x) holds a group number until this point. It is then overwritten with a ball
 			' drawn at random from that group.

@@ -84,6 +84,10 @@ Friend Class frmKombin
 		End If
 		
 		If z <> 10 Then
+			' Number holds group numbers here, not balls, so it is cleared and F7 saves nothing.
+			For x = 1 To 10
+				Number(x) = 0
+			Next 
 			KolonUret = False: Exit Function
 		End If
 		

@@ -491,6 +491,10 @@ Friend Class frmLoto
 		If z <> 10 Then
 			VB.Beep()
 			MsgBox("Guruplama koşullarına uygun kombinasyon yok!" & Chr(13) & Chr(13) & "(Gurup koşullarını dosyadan yükleyin veya yeni sayı gurupları oluşturun.)", MsgBoxStyle.Exclamation, " ON NUMARA Uyarlama 3.0   © Mert Kaya 2006")
+			' Main.Numara holds group numbers here, not balls, so it is cleared and nothing is saved.
+			For x = 1 To 10
+				Main.Numara(x) = 0
+			Next 
 		Else
 			For x = 1 To 10
 				y = Main.Numara(x)

@@ -64,6 +64,7 @@ Public Class ArbitGrpTests
         Window.Combo2(1).Text = "2"
         Dim Messages = Answer(Sub() Press(Window, Keys.F1), "OK")
         Assert.Contains("uygun kombinasyon yok", Assert.Single(Messages))
+        Assert.Empty(Answer(Sub() Press(Window, Keys.F7)))
     End Sub
 
     <Fact> Public Sub GroupingSavesAndLoadsBack()
@@ -112,6 +113,14 @@ Public Class ArbitGrpTests
         Assert.Equal("Kapat", Combinator.Command2.Text)
         Assert.InRange(ReadList().Count, 5, 1000)
         Assert.Equal(20 * 22, FileLen("ONNUMARA.OLD"))
+
+        ' A list whose limits can't make ten stops at once and leaves no column to add.
+        Window.Combo2(0).Text = "2"
+        Window.Combo2(1).Text = "2"
+        Answer(Sub() Press(Window, Keys.F5), "Yes")
+        Combinator.Command1.PerformClick()
+        WaitFor(Function() Not Combinator.Timer1.Enabled)
+        Assert.Empty(Answer(Sub() Press(Window, Keys.F7)))
     End Sub
 
     <Fact> Public Sub PruneRemovesTheColumnsThatBreakTheGroups()

@@ -68,6 +68,7 @@ Public Class LotoTests
         Answer(Sub() Loto.mnuGuruplariYukle.PerformClick(), "Yes")
         Dim Messages = Answer(Sub() Press(Loto, Keys.F1), "OK")
         Assert.Contains("uygun kombinasyon yok", Assert.Single(Messages))
+        Assert.Empty(Answer(Sub() Press(Loto, Keys.F6)))
     End Sub
 
     <Fact> Public Sub RandomBallShowsOneBallInEverySlot()
