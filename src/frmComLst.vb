@@ -169,8 +169,9 @@ Friend Class frmComLst
 			SonKayit = FileLen("ONNUMARA.LST") / Len(Kolon)
 			If SonKayit > 0 Then
 				' KayitNo briefly holds the 1-based row entered. The default 0, or any value
-				' outside 1..SonKayit, leaves the file unchanged.
+				' outside 1..SonKayit, leaves the file unchanged; a negative one shows the top.
 				KayitNo = Val(InputBox("Silmek istediğiniz kolon numarasını girin.", "İstenmeyen Kolonun Silinmesi", "0"))
+				If KayitNo < 0 Then KayitNo = 0
 				If KayitNo > 0 And KayitNo <= SonKayit Then
 					FileCopy("ONNUMARA.LST", "ONNUMARA.OLD")
 					' The only row is removed by deleting the file itself.
@@ -431,11 +432,12 @@ Friend Class frmComLst
         Eslesen = Benzerlik
         If MsgBox("Kendisinden önceki bir kolonla " & CStr(Benzerlik) & " benzer olan kolonları silmek istiyormusunuz ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Benzer Kolonların Silinmesi") = MsgBoxResult.Yes Then
             FileCopy("ONNUMARA.LST", "ONNUMARA.OLD")
+            FileCopy("ONNUMARA.LST", "ONNUMARA.TMP")
             DosyaNo = FreeFile()
-            ' ONNUMARA.OLD is the working file: removed rows are tagged in it, then the survivors
-            ' are written to a fresh ONNUMARA.LST.
-            FileOpen(DosyaNo, "ONNUMARA.OLD", OpenMode.Random, , , Len(Kolon))
-            SonKayit = FileLen("ONNUMARA.OLD") / Len(Kolon)
+            ' ONNUMARA.TMP is the working file: removed rows are tagged in it, then the survivors
+            ' are written to a fresh ONNUMARA.LST. ONNUMARA.OLD keeps the list as it was.
+            FileOpen(DosyaNo, "ONNUMARA.TMP", OpenMode.Random, , , Len(Kolon))
+            SonKayit = FileLen("ONNUMARA.TMP") / Len(Kolon)
             If SonKayit > 1 Then
                 For ZZ = 1 To SonKayit - 1
                     Me.Text = " FAZ 1 - % " & CStr(Int(100 * ZZ / (SonKayit - 1)))
@@ -486,6 +488,7 @@ Friend Class frmComLst
                 Next ZZ
                 FileClose(DosyaNo)
                 FileClose(YeniDosyaNo)
+                Kill("ONNUMARA.TMP")
                 KayitNo = 0
                 ShowPage()
             End If

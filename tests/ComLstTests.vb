@@ -35,6 +35,7 @@ Public Class ComLstTests
         Dim List = Columns(5)
         Dim Window = OpenList(List)
         Answer(Sub() Press(Window, Keys.F3), "9")
+        Answer(Sub() Press(Window, Keys.F3), "-3")
         Assert.Equal(5, ReadList().Count)
         Answer(Sub() Press(Window, Keys.F3), "3")
         Assert.Equal({List(0), List(1), List(3), List(4)}, ReadList())
@@ -60,8 +61,10 @@ Public Class ComLstTests
         Dim B As Short() = {1, 2, 3, 4, 5, 6, 7, 8, 20, 21}
         Dim D = BallsFrom(30, 39)
         Dim Window = OpenList(A, B, A.Reverse().ToArray(), D)
+        Dim Original = File.ReadAllBytes("ONNUMARA.LST")
         Answer(Sub() Press(Window, Keys.F8), "Yes")
         Assert.Equal({A, B, D}, ReadList())
+        Assert.Equal(Original, File.ReadAllBytes("ONNUMARA.OLD"))
         Answer(Sub() Press(Window, Keys.F7), "8", "Yes")
         Assert.Equal({A, D}, ReadList())
     End Sub
