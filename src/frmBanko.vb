@@ -266,7 +266,7 @@ Friend Class frmBanko
         Index = Text1.GetIndex(sender)
         Dim ys As Short = CShort(Val(Text1(Index).Text))
         ' Val gives 0 for empty or non-numeric text, so anything outside 1 to 80 clears the box.
-        If ys = 0 Or ys > 80 Then Text1(Index).Text = "" Else Text1(Index).Text = CStr(ys)
+        If ys < 1 Or ys > 80 Then Text1(Index).Text = "" Else Text1(Index).Text = CStr(ys)
     End Sub
 
     Private Sub Text1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress

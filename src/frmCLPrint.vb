@@ -254,6 +254,7 @@ L2:
 				YPos = TopMargin + (Me.count * PrintFont.GetHeight(e.Graphics))
 				e.Graphics.DrawString(PrintData, PrintFont, System.Drawing.Brushes.Black, LeftMargin, YPos, New StringFormat)
 				e.HasMorePages = False
+				PrintFont.Dispose()
 				Exit Sub
 			End If
 		Loop 
@@ -262,6 +263,7 @@ L2:
 		' resumes there.
 		e.HasMorePages = True
 		sayfa = CShort(sayfa + 1)
+		PrintFont.Dispose()
 	End Sub
 	
     ''' <summary>
