@@ -1,3 +1,6 @@
+Option Strict Off
+Option Explicit On
+
 Partial Class frmArbitGrp
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
@@ -93,5 +96,80 @@ Partial Class frmArbitGrp
 	Public WithEvents _Combo1_8 As System.Windows.Forms.ComboBox
 	Public WithEvents _Combo1_9 As System.Windows.Forms.ComboBox
 	Public WithEvents _Combo2_9 As System.Windows.Forms.ComboBox
+	Public WithEvents _Combo2_8 As System.Windows.Forms.ComboBox
+	Public WithEvents _Combo2_7 As System.Windows.Forms.ComboBox
+	Public WithEvents _Combo2_6 As System.Windows.Forms.ComboBox
+	Public WithEvents _Combo2_5 As System.Windows.Forms.ComboBox
+	Public WithEvents _Combo2_4 As System.Windows.Forms.ComboBox
+	Public WithEvents _Combo2_3 As System.Windows.Forms.ComboBox
+	Public WithEvents _Combo2_2 As System.Windows.Forms.ComboBox
+	Public WithEvents _Combo2_1 As System.Windows.Forms.ComboBox
+	Public WithEvents _Combo2_0 As System.Windows.Forms.ComboBox
+    Public WithEvents cmdClose As System.Windows.Forms.Button
+    Public WithEvents cmdClear As System.Windows.Forms.Button
+    Public WithEvents cmdDraw As System.Windows.Forms.Button
+	Public WithEvents _Option1_9 As System.Windows.Forms.RadioButton
+	Public WithEvents _Option1_8 As System.Windows.Forms.RadioButton
+	Public WithEvents _Option1_7 As System.Windows.Forms.RadioButton
+	Public WithEvents _Option1_6 As System.Windows.Forms.RadioButton
+	Public WithEvents _Option1_5 As System.Windows.Forms.RadioButton
+	Public WithEvents _Option1_4 As System.Windows.Forms.RadioButton
+	Public WithEvents _Option1_3 As System.Windows.Forms.RadioButton
+	Public WithEvents _Option1_2 As System.Windows.Forms.RadioButton
+	Public WithEvents _Option1_1 As System.Windows.Forms.RadioButton
+	Public WithEvents _Option1_0 As System.Windows.Forms.RadioButton
+	Public WithEvents Shape1 As System.Windows.Forms.Label
+	Public WithEvents _Label2_0 As System.Windows.Forms.Label
+	Public WithEvents _Label2_2 As System.Windows.Forms.Label
+	Public WithEvents _Label2_4 As System.Windows.Forms.Label
+	Public WithEvents _Label2_6 As System.Windows.Forms.Label
+	Public WithEvents _Label2_8 As System.Windows.Forms.Label
+	Public WithEvents _Label2_10 As System.Windows.Forms.Label
+	Public WithEvents _Label2_12 As System.Windows.Forms.Label
+	Public WithEvents _Label2_14 As System.Windows.Forms.Label
+	Public WithEvents _Label2_16 As System.Windows.Forms.Label
+	Public WithEvents _Label2_18 As System.Windows.Forms.Label
+	Public WithEvents _Label2_19 As System.Windows.Forms.Label
+	Public WithEvents _Label2_17 As System.Windows.Forms.Label
+	Public WithEvents _Label2_15 As System.Windows.Forms.Label
+	Public WithEvents _Label2_13 As System.Windows.Forms.Label
+	Public WithEvents _Label2_11 As System.Windows.Forms.Label
+	Public WithEvents _Label2_9 As System.Windows.Forms.Label
+	Public WithEvents _Label2_7 As System.Windows.Forms.Label
+	Public WithEvents _Label2_5 As System.Windows.Forms.Label
+	Public WithEvents _Label2_3 As System.Windows.Forms.Label
+	Public WithEvents _Label2_1 As System.Windows.Forms.Label
+	Public WithEvents _lblWindow_9 As System.Windows.Forms.Label
+	Public WithEvents _lblWindow_8 As System.Windows.Forms.Label
+	Public WithEvents _lblWindow_7 As System.Windows.Forms.Label
+	Public WithEvents _lblWindow_6 As System.Windows.Forms.Label
+	Public WithEvents _lblWindow_5 As System.Windows.Forms.Label
+	Public WithEvents _lblWindow_4 As System.Windows.Forms.Label
+	Public WithEvents _lblWindow_3 As System.Windows.Forms.Label
+	Public WithEvents _lblWindow_2 As System.Windows.Forms.Label
+	Public WithEvents _lblWindow_1 As System.Windows.Forms.Label
+	Public WithEvents _lblWindow_0 As System.Windows.Forms.Label
+	Public WithEvents Combo1 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+	Public WithEvents Combo2 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+	Public WithEvents Label2 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents Option1 As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+	Public WithEvents cmdBall As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+	Public WithEvents lblWindow As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents mnuCFGLoad As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuCFGSave As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuLine As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuCFGFile As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuNewDraw As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuDrawSaveRnd As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuDraw As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuNewLst As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuModifyLst As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuShowLst As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuCombinate As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuFKeys As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuAGAbout As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
 #End Region 
 End Class

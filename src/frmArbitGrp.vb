@@ -78,7 +78,7 @@ Partial Friend Class frmArbitGrp
 	Dim Index As Short
     ''' <summary>
     ''' Under VB array bounds, WinMax(9) holds ten entries, indices 0 through 9. That matches the
-    ''' ten Option1, Combo1, Combo2 and lblWindow controls declared above.
+    ''' ten Option1, Combo1, Combo2 and lblWindow controls of the form.
     ''' </summary>
     Dim WinMax(9) As Short
 	Dim x As Short
