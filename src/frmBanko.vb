@@ -108,8 +108,7 @@ Friend Class frmBanko
     Private Sub frmBanko_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        ' Key code 27 is Escape.
-        If KeyCode = 27 Then Me.Close()
+        If KeyCode = System.Windows.Forms.Keys.Escape Then Me.Close()
         If KeyCode = System.Windows.Forms.Keys.F1 Then Command1_Click(Command1, New System.EventArgs())
         If KeyCode = System.Windows.Forms.Keys.F2 Then Command3_Click(Command3, New System.EventArgs())
         If KeyCode = System.Windows.Forms.Keys.F3 Then Command4_Click(Command4, New System.EventArgs())

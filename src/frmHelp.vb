@@ -21,11 +21,9 @@ Friend Class frmHelp
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Select Case KeyCode
-			' Keys.Escape closes the window, matching the ESC line of the help text.
-			Case 27
+			Case System.Windows.Forms.Keys.Escape
 				Me.Close()
-			' Keys.F10 shows the version box, matching the F10 line of the help text.
-			Case 121
+			Case System.Windows.Forms.Keys.F10
 				MsgBox("Uyarlama 3.0 DERLEME: 2006.11.6" & Chr(13) & Chr(13) & "deniz@dkaya.example", MsgBoxStyle.OkOnly, "ON NUMARA Uyarlama 3.0 RANDOMİZER")
 		End Select
 	End Sub

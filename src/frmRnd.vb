@@ -75,12 +75,11 @@ Friend Class frmRnd
 	Private Sub frmRnd_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' Esc closes the form, F1 creates the list and F10 shows the key help.
-		If KeyCode = 27 Then
+		If KeyCode = System.Windows.Forms.Keys.Escape Then
 			Close()
-		ElseIf KeyCode = 112 Then 
+		ElseIf KeyCode = System.Windows.Forms.Keys.F1 Then 
 			Command1_Click(Command1, New System.EventArgs())
-		ElseIf KeyCode = 121 Then 
+		ElseIf KeyCode = System.Windows.Forms.Keys.F10 Then 
 			MsgBox("F1= Oluştur" & vbCr & vbCr & "ESC= İptal/Kapat", MsgBoxStyle.OkOnly, " FONKSİYON TUŞLARI")
 		End If
 	End Sub
