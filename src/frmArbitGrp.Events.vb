@@ -237,7 +237,6 @@ Partial Friend Class frmArbitGrp
 	
     Private Sub frmArbitGrp_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Select Case True
             Case KeyCode = System.Windows.Forms.Keys.LButton
                 Me.Close()
@@ -305,7 +304,7 @@ Partial Friend Class frmArbitGrp
 		Shape1.Left = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(lblWindow(Index).Left) - 120)
 		
 		' Groups are numbered 1 to 10 so AktifPencere can index the BWin columns directly.
-		AktifPencere = CShort(Index + 1)
+		AktifPencere = Index + 1
 	End Sub
 	
     Private Sub frmArbitGrp_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
@@ -489,7 +488,7 @@ Partial Friend Class frmArbitGrp
 		
 		Shape1.Left = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(lblWindow(Index).Left) - 120)
 		
-		AktifPencere = CShort(Index + 1)
+		AktifPencere = Index + 1
 	End Sub
 	
     Private Sub cmdSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSave.Click

@@ -107,7 +107,6 @@ Friend Class frmBanko
 
     Private Sub frmBanko_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Escape Then Me.Close()
         If KeyCode = System.Windows.Forms.Keys.F1 Then Command1_Click(Command1, New System.EventArgs())
         If KeyCode = System.Windows.Forms.Keys.F2 Then Command3_Click(Command3, New System.EventArgs())
@@ -263,7 +262,7 @@ Friend Class frmBanko
         ' Setting Text here raises TextChanged again. The second pass finds the same value and
         ' leaves it as it is.
         Index = Text1.GetIndex(sender)
-        Dim ys As Short = CShort(Val(Text1(Index).Text))
+        Dim ys As Short = Val(Text1(Index).Text)
         ' Val gives 0 for empty or non-numeric text, so anything outside 1 to 80 clears the box.
         If ys < 1 Or ys > 80 Then Text1(Index).Text = "" Else Text1(Index).Text = CStr(ys)
     End Sub

@@ -15,8 +15,8 @@ Friend Class frmCLPrint
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         ' Val ignores trailing non-digits and gives 0 for empty text, and the range check below
         ' rejects 0.
-        PrintStartNum = CShort(VB.Val(Text1.Text))
-        PrintStopNum = CShort(VB.Val(Text2.Text))
+        PrintStartNum = VB.Val(Text1.Text)
+        PrintStopNum = VB.Val(Text2.Text)
 		
 		' The parsed values are shown back, so the boxes hold the numbers that are used.
 		Text1.Text = CStr(PrintStartNum)
@@ -35,7 +35,7 @@ Friend Class frmCLPrint
 		
         ' This is the number of records, e.g. a file ten times Len(Kolon) long holds records 1 to
         ' 10.
-        SonKayit = CShort(FileLen("ONNUMARA.LST") / Len(Kolon))
+        SonKayit = FileLen("ONNUMARA.LST") / Len(Kolon)
 		
 		If PrintStartNum < 1 Or PrintStartNum > SonKayit Then
 			VB.Beep()
@@ -51,7 +51,7 @@ Friend Class frmCLPrint
 			' The relative names ONNUMARA.LST and ONNUMARA.TXT depend on the current directory,
 			' which is restored at L0.
 			CDIR = CurDir()
-			DosyaNo = CShort(FreeFile())
+			DosyaNo = FreeFile()
 			' Random mode with record length Len(Kolon) lets FileGet read record KayitNo directly,
 			' counting from 1.
 			FileOpen(DosyaNo, "ONNUMARA.LST", OpenMode.Random, , , Len(Kolon))
@@ -98,7 +98,6 @@ L2:
 
     Private Sub frmCLPrint_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Select Case KeyCode
             Case System.Windows.Forms.Keys.Escape
                 Me.Close()
@@ -144,10 +143,9 @@ L2:
 		' counting from 1.
 		FileOpen(NF, "ONNUMARA.TXT", OpenMode.Binary, , , 1)
 		txtDocument = "< ON NUMARA Uyarlama 3.0 >" & Chr(13) & Chr(10) & "Kombinasyon Listesi [ " & Now & " ]" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
-		Q = Len(txtDocument)
 		Dim ByteVal, L As Integer
 		' ByteVal counts the bytes written so far, so each line goes from byte ByteVal + 1 on.
-		ByteVal = Q
+		ByteVal = Len(txtDocument)
 		Me.Text = " Dosyaya yazılıyor..."
 		For Q = 1 To Len(txtDocument)
 			PrtVL.Value = Mid(txtDocument, Q, 1)
@@ -216,11 +214,10 @@ L2:
 		Dim LeftMargin As Single = e.MarginBounds.Left
 		Dim TopMargin As Single = e.MarginBounds.Top
 		Dim linecount As Single = 0
-		PrintData = Nothing
 		Dim PrintFont As New System.Drawing.Font("Microsoft Sans Serif", 11)
 		' This is the number of lines that fit between the margins, e.g. a height of 700 with a
 		' font height of 17.5 gives 40 lines.
-		linecount = CSng(e.MarginBounds.Height / PrintFont.GetHeight(e.Graphics))
+		linecount = e.MarginBounds.Height / PrintFont.GetHeight(e.Graphics)
 		If sayfa = 1 Then
 			PrintData = "< ON NUMARA Uyarlama 3.0 RANDOMİZER >"
 			' Calculate the position that should be set next.
@@ -238,20 +235,20 @@ L2:
 		End If
 		e.Graphics.DrawString(PrintData, PrintFont, System.Drawing.Brushes.Black, LeftMargin, YPos, New StringFormat)
 		' countinue printing as here to the end of the page.
-		Do While Me.count < linecount
+		Do While count < linecount
 			PrintData = CombinationLineStr(KayitNo)
 			' Calculate the position that should be set next.
-			YPos = TopMargin + (Me.count * PrintFont.GetHeight(e.Graphics))
+			YPos = TopMargin + (count * PrintFont.GetHeight(e.Graphics))
 			' Print the text
 			e.Graphics.DrawString(PrintData, PrintFont, System.Drawing.Brushes.Black, LeftMargin, YPos, New StringFormat)
 			' Next iteration
-			count = CShort(Me.count + 1)
+			count = count + 1
 			If KayitNo < PrintStopNum Then
-				KayitNo = CShort(KayitNo + 1)
+				KayitNo = KayitNo + 1
 			Else
-				Me.count = CShort(Me.count + 1)
+				count = count + 1
 				PrintData = "< Toplam " & CStr(1 + PrintStopNum - PrintStartNum) & " kombinasyon. >"
-				YPos = TopMargin + (Me.count * PrintFont.GetHeight(e.Graphics))
+				YPos = TopMargin + (count * PrintFont.GetHeight(e.Graphics))
 				e.Graphics.DrawString(PrintData, PrintFont, System.Drawing.Brushes.Black, LeftMargin, YPos, New StringFormat)
 				e.HasMorePages = False
 				PrintFont.Dispose()
@@ -262,7 +259,7 @@ L2:
 		' The page is full and KayitNo already holds the next record, so the next PrintPage call
 		' resumes there.
 		e.HasMorePages = True
-		sayfa = CShort(sayfa + 1)
+		sayfa = sayfa + 1
 		PrintFont.Dispose()
 	End Sub
 	

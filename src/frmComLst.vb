@@ -28,7 +28,6 @@ Friend Class frmComLst
 	Dim Sayilar As String
     Private Sub frmComLst_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Select Case KeyCode
             Case System.Windows.Forms.Keys.Escape
                 Me.Close()
@@ -101,7 +100,7 @@ Friend Class frmComLst
 		FileOpen(DosyaNo, "ONNUMARA.LST", OpenMode.Random, , , Len(Kolon))
 		SonKayit = FileLen("ONNUMARA.LST") / Len(Kolon)
 		If SonKayit < 1 Then
-			FileClose((DosyaNo))
+			FileClose(DosyaNo)
 			Beep()
 			MsgBox("Kombinasyon Listesi dosyası 'ONNUMARA.LST' boş!", MsgBoxStyle.Exclamation, "ON NUMARA Uyarlama 3.0")
 			Kill("ONNUMARA.LST")
@@ -128,7 +127,7 @@ Friend Class frmComLst
 				Sayilar = CStr(KayitNo + x)
 				' Pads the row number with zeros to the width of the highest row number, so row 7
 				' of 1234 shows as 0007.
-				y = CShort(Len(CStr(SonKayit)) - Len(Sayilar))
+				y = Len(CStr(SonKayit)) - Len(Sayilar)
 				If y > 0 Then
 					' The end value is read once before the loop starts, so reusing y as the
 					' counter still runs the padding y times.
@@ -145,20 +144,20 @@ Friend Class frmComLst
 				Next 
 				Label1.Text = Label1.Text & "Kolon - " & Sayilar & " : "
 				If Kolon.Sayi(1) < 10 Then
-                    Sayilar = " 0" & CStr(CInt(Kolon.Sayi(1)))
+                    Sayilar = " 0" & CStr(Kolon.Sayi(1))
 				Else
-                    Sayilar = " " & CStr(CInt(Kolon.Sayi(1)))
+                    Sayilar = " " & CStr(Kolon.Sayi(1))
 				End If
 				For y = 2 To 10
 					If Kolon.Sayi(y) < 10 Then
-                        Sayilar = Sayilar & ", 0" & CStr(CInt(Kolon.Sayi(y)))
+                        Sayilar = Sayilar & ", 0" & CStr(Kolon.Sayi(y))
 					Else
-                        Sayilar = Sayilar & ", " & CStr(CInt(Kolon.Sayi(y)))
+                        Sayilar = Sayilar & ", " & CStr(Kolon.Sayi(y))
 					End If
 				Next 
 				Label1.Text = Label1.Text & Sayilar & "  [ " & CStr(CSUM) & " ]" & vbCr & vbLf
 			Next 
-			FileClose((DosyaNo))
+			FileClose(DosyaNo)
 		End If
 	End Sub
 	
@@ -201,8 +200,8 @@ Friend Class frmComLst
 						End If
 						' FileCopy raises an error on a file that is still open, so both files are
 						' closed first.
-						FileClose((DosyaNo))
-						FileClose((YeniDosyaNo))
+						FileClose(DosyaNo)
+						FileClose(YeniDosyaNo)
 						FileCopy("ONNUMARA.YLS", "ONNUMARA.LST")
 						Kill("ONNUMARA.YLS")
 						' Turns the 1-based row back into a zero-based start, so the row that
@@ -290,7 +289,7 @@ Friend Class frmComLst
 						If i > 0 Then
 							' With no survivors the list file is deleted rather than left empty.
 							If YeniKayitNo < 1 Then
-								FileClose((DosyaNo))
+								FileClose(DosyaNo)
 								Kill("ONNUMARA.LST")
 							Else
 								' Random mode opens an existing file without truncating it, so a
@@ -310,14 +309,14 @@ Friend Class frmComLst
 									Me.Text = " Faz 2 - Kolon : " & CStr(KayitNo) & " [ " & CStr(YeniKayitNo) & " ]"
 								Next 
 								FileClose(DosyaNo)
-								FileClose((YeniDosyaNo))
+								FileClose(YeniDosyaNo)
 								FileCopy("ONNUMARA.TMP", "ONNUMARA.LST")
 								Kill("ONNUMARA.TMP")
 							End If
 							KayitNo = 0
 							ShowPage()
 						Else
-							FileClose((DosyaNo))
+							FileClose(DosyaNo)
 						End If
 					End If
 				End If
@@ -391,7 +390,7 @@ Friend Class frmComLst
 						End If
 						If i > 0 Then
 							If YeniKayitNo < 1 Then
-								FileClose((DosyaNo))
+								FileClose(DosyaNo)
 								Kill("ONNUMARA.LST")
 							Else
 								If Dir("ONNUMARA.TMP", FileAttribute.Normal) = "ONNUMARA.TMP" Then Kill("ONNUMARA.TMP")
@@ -407,14 +406,14 @@ Friend Class frmComLst
 									Me.Text = " FAZ 2 - Kolon : " & CStr(KayitNo) & " [ " & CStr(YeniKayitNo) & " ]"
 								Next 
 								FileClose(DosyaNo)
-								FileClose((YeniDosyaNo))
+								FileClose(YeniDosyaNo)
 								FileCopy("ONNUMARA.TMP", "ONNUMARA.LST")
 								Kill("ONNUMARA.TMP")
 							End If
 							KayitNo = 0
 							ShowPage()
 						Else
-							FileClose((DosyaNo))
+							FileClose(DosyaNo)
 						End If
 					End If
 				End If
@@ -427,9 +426,7 @@ Friend Class frmComLst
     ''' earlier row that is still kept. 10 removes rows holding the same ten numbers in any order; 8
     ''' also removes a row that differs from an earlier one in two numbers.
     ''' </summary>
-    Private Sub BenzerKolonlariSil(ByRef Benzerlik As Short)
-        Dim Eslesen As Short
-        Eslesen = Benzerlik
+    Private Sub BenzerKolonlariSil(ByVal Benzerlik As Short)
         If MsgBox("Kendisinden önceki bir kolonla " & CStr(Benzerlik) & " benzer olan kolonları silmek istiyormusunuz ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Benzer Kolonların Silinmesi") = MsgBoxResult.Yes Then
             FileCopy("ONNUMARA.LST", "ONNUMARA.OLD")
             FileCopy("ONNUMARA.LST", "ONNUMARA.TMP")
@@ -462,7 +459,7 @@ Friend Class frmComLst
                                         y = y + 1
                                     End If
                                 Next x
-                                If y >= Eslesen Then
+                                If y >= Benzerlik Then
                                     Kolon.Sayi(1) = 0
                                     FilePut(DosyaNo, Kolon, YY)
                                 End If
@@ -548,12 +545,10 @@ Friend Class frmComLst
 		If UCase(Dir("ONNUMARA.LST", FileAttribute.Normal)) = "ONNUMARA.LST" Then
 			SonKayit = FileLen("ONNUMARA.LST") / Len(Kolon)
 			If SonKayit > 1 Then
-				ZZ = CInt(Val(InputBox("Kolonları birbiriyle olan benzerliklerini sınırlayarak elemek için, benzerlik silme değerini girin." & vbCr & "(Bu değerden daha az benzer olan kolonlar silinmeyecek.)", "Benzer KolonLarın Silinmesi", "10")))
+				ZZ = Val(InputBox("Kolonları birbiriyle olan benzerliklerini sınırlayarak elemek için, benzerlik silme değerini girin." & vbCr & "(Bu değerden daha az benzer olan kolonlar silinmeyecek.)", "Benzer KolonLarın Silinmesi", "10"))
 				If ZZ > 0 And ZZ <= 10 Then
-					' x is a Short, matching the ByRef Short parameter of BenzerKolonlariSil.
-					x = ZZ
 					Beep()
-                    BenzerKolonlariSil(x)
+                    BenzerKolonlariSil(ZZ)
 				End If
 			End If
 		End If

@@ -19,7 +19,6 @@ Friend Class frmHelp
 	''' </summary>
 	Private Sub frmHelp_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Select Case KeyCode
 			Case System.Windows.Forms.Keys.Escape
 				Me.Close()

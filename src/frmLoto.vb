@@ -227,24 +227,23 @@ Friend Class frmLoto
     End Sub
 
 	Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
-		Dim x As Short = 0
 		' Called with 0, its result is checked against 10 before any draw is shown.
-		If Main.GetRandomSelectedBalls(x) < 10 Then
+		If Main.GetRandomSelectedBalls(0) < 10 Then
 			MsgBox("En az 10 top seçmeniz gerekir !" & Chr(13) & Chr(13) & "Top seçme formunu açmak için F2 tuşuna basın...", MsgBoxStyle.Exclamation, "! ON NUMARA Uyarlama 3.0 !")
 			Timer1.Enabled = False
 			Exit Sub
 		End If
 
-		x = 1 : Label1.Text = Main.GetRandomSelectedBalls(x)
-		x = 2 : Label2.Text = Main.GetRandomSelectedBalls(x)
-		x = 3 : Label3.Text = Main.GetRandomSelectedBalls(x)
-		x = 4 : Label4.Text = Main.GetRandomSelectedBalls(x)
-		x = 5 : Label5.Text = Main.GetRandomSelectedBalls(x)
-		x = 6 : Label6.Text = Main.GetRandomSelectedBalls(x)
-		x = 7 : Label7.Text = Main.GetRandomSelectedBalls(x)
-		x = 8 : Label8.Text = Main.GetRandomSelectedBalls(x)
-		x = 9 : Label9.Text = Main.GetRandomSelectedBalls(x)
-		x = 10 : Label10.Text = Main.GetRandomSelectedBalls(x)
+		Label1.Text = Main.GetRandomSelectedBalls(1)
+		Label2.Text = Main.GetRandomSelectedBalls(2)
+		Label3.Text = Main.GetRandomSelectedBalls(3)
+		Label4.Text = Main.GetRandomSelectedBalls(4)
+		Label5.Text = Main.GetRandomSelectedBalls(5)
+		Label6.Text = Main.GetRandomSelectedBalls(6)
+		Label7.Text = Main.GetRandomSelectedBalls(7)
+		Label8.Text = Main.GetRandomSelectedBalls(8)
+		Label9.Text = Main.GetRandomSelectedBalls(9)
+		Label10.Text = Main.GetRandomSelectedBalls(10)
 
 		Zaman = Zaman + 1
 
@@ -254,11 +253,11 @@ Friend Class frmLoto
 			Zaman = 0
 			Timer1.Enabled = False
 			VB.Beep()
-            Main.Numara(1) = CShort(Label1.Text) : Main.Numara(2) = CShort(Label2.Text)
-            Main.Numara(3) = CShort(Label3.Text) : Main.Numara(4) = CShort(Label4.Text)
-            Main.Numara(5) = CShort(Label5.Text) : Main.Numara(6) = CShort(Label6.Text)
-            Main.Numara(7) = CShort(Label7.Text) : Main.Numara(8) = CShort(Label8.Text)
-            Main.Numara(9) = CShort(Label9.Text) : Main.Numara(10) = CShort(Label10.Text)
+            Main.Numara(1) = Label1.Text : Main.Numara(2) = Label2.Text
+            Main.Numara(3) = Label3.Text : Main.Numara(4) = Label4.Text
+            Main.Numara(5) = Label5.Text : Main.Numara(6) = Label6.Text
+            Main.Numara(7) = Label7.Text : Main.Numara(8) = Label8.Text
+            Main.Numara(9) = Label9.Text : Main.Numara(10) = Label10.Text
 		End If
 
 	End Sub
@@ -505,7 +504,7 @@ Friend Class frmLoto
 				Next 
 
 				If Main.CB(0) > 0 Then
-					Main.Numara(x) = Main.CB((VB.Int(Main.CB(0) * Rnd()) + 1))
+					Main.Numara(x) = Main.CB(VB.Int(Main.CB(0) * Rnd()) + 1)
 					For z = 1 To 44
 						' The chosen ball is negated so that it cannot be picked again for another
 						' slot of the same group.

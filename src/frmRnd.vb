@@ -74,7 +74,6 @@ Friend Class frmRnd
 	
 	Private Sub frmRnd_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If KeyCode = System.Windows.Forms.Keys.Escape Then
 			Close()
 		ElseIf KeyCode = System.Windows.Forms.Keys.F1 Then 
