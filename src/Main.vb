@@ -63,7 +63,7 @@ Module Main
 	Public PrnGun As String
 	Public PrnTarih As String
 	Public KLTDY As Boolean
-	Public RNDCC As Integer = 1 'Unique Random Numbers ID Date and Time
+	Public RNDCC As Integer = 1 'number of columns that frmKombin makes
 	
 	''' <summary>
 	''' In Torba, Banko and GRSBTorba, index 0 holds the count and the balls start at index 1.

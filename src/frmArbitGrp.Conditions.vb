@@ -88,7 +88,7 @@ Partial Friend Class frmArbitGrp
 		Next x
 		
 	End Sub
-	Private Sub WhatIsONNUMARA()
+	Private Sub WhatIsArbitraryGrouping()
 		
 		Call MsgBox("Keyfi Guruplama İlkesi:" & vbCr & vbCr & "Toplar her bir gurubun kombinasyonlarda yer alabilecek en az ve en çok top sayısına göre elenir ve koşullara uygun olanları kombinasyon listesi dosyasına kayıtlanır. Guruplama en çok 10 adet olabilir ve (10 top tamamlanıncaya kadar) guruplar gurup numara sırasına göre önceliklidir." & vbCr & vbCr & "Keyfi Guruplama ilkesi Kanada'dan Ayşe Demir tarafından 2003 yılında önerilmiştir ve Mehmet Kaya tarafından programlanmıştır.", MsgBoxStyle.OkOnly, "© Mehmet Kaya - 2006  [ http://www.onnumara.example/download/onnumara.html ]")
 		

@@ -288,7 +288,7 @@ Partial Friend Class frmArbitGrp
                 cmdClear_Click(cmdClear, New System.EventArgs())
                 Return
             Case KeyCode = System.Windows.Forms.Keys.F11
-                WhatIsONNUMARA()
+                WhatIsArbitraryGrouping()
                 Return
             Case KeyCode = System.Windows.Forms.Keys.F12
                 MsgBox("ON NUMARA Uyarlama 3.0 RANDOMİZER" & vbCr & "DERLEME= 2006.11.6" & vbCr & "destek@example.com", MsgBoxStyle.OkOnly, "© Ahmet Yılmaz [ Kasım 2006 ]")
@@ -354,7 +354,7 @@ Partial Friend Class frmArbitGrp
 	End Sub
 	
     Public Sub mnuAGAbout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAGAbout.Click
-        WhatIsONNUMARA()
+        WhatIsArbitraryGrouping()
     End Sub
 	
 	Public Sub mnuCFGLoad_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCFGLoad.Click

@@ -23,7 +23,7 @@ Partial Class frmComLst
     Friend WithEvents mnuTxtYap As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuDeleteOne As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuESC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDeleteList As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuSeperatorLine As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ÇıkışESCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuDelPositive As System.Windows.Forms.ToolStripMenuItem
@@ -44,7 +44,7 @@ Partial Class frmComLst
         Me.mnuTxtYap = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuPrint = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuDeleteOne = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuESC = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuDeleteList = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuSeperatorLine = New System.Windows.Forms.ToolStripSeparator()
         Me.ÇıkışESCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuEleme = New System.Windows.Forms.ToolStripMenuItem()
@@ -79,7 +79,7 @@ Partial Class frmComLst
         '
         'mnuDosya
         '
-        Me.mnuDosya.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuTxtYap, Me.mnuPrint, Me.mnuDeleteOne, Me.mnuESC, Me.mnuSeperatorLine, Me.ÇıkışESCToolStripMenuItem})
+        Me.mnuDosya.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuTxtYap, Me.mnuPrint, Me.mnuDeleteOne, Me.mnuDeleteList, Me.mnuSeperatorLine, Me.ÇıkışESCToolStripMenuItem})
         Me.mnuDosya.Name = "mnuDosya"
         Me.mnuDosya.Size = New System.Drawing.Size(49, 20)
         Me.mnuDosya.Text = "Dosya"
@@ -102,11 +102,11 @@ Partial Class frmComLst
         Me.mnuDeleteOne.Size = New System.Drawing.Size(271, 22)
         Me.mnuDeleteOne.Text = "Bir kolon sil (F3)"
         '
-        'mnuESC
+        'mnuDeleteList
         '
-        Me.mnuESC.Name = "mnuESC"
-        Me.mnuESC.Size = New System.Drawing.Size(271, 22)
-        Me.mnuESC.Text = "Listeyi sil (F4)"
+        Me.mnuDeleteList.Name = "mnuDeleteList"
+        Me.mnuDeleteList.Size = New System.Drawing.Size(271, 22)
+        Me.mnuDeleteList.Text = "Listeyi sil (F4)"
         '
         'mnuSeperatorLine
         '

@@ -427,7 +427,7 @@ Friend Class frmLoto
 	End Sub
 
 
-	Private Sub FonksiyonMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BilgiF10MenuItem.Click
+	Private Sub BilgiF10MenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BilgiF10MenuItem.Click
 
 		frmHelp.Show()
 
