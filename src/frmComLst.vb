@@ -586,7 +586,7 @@ Friend Class frmComLst
 		DeleteComListColumn()
 	End Sub
 	
-	Private Sub mnuESC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuDeleteList.Click
+	Private Sub mnuDeleteList_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuDeleteList.Click
 		KombinasyonListesiniSil()
 	End Sub
 	
